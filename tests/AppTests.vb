@@ -17,4 +17,13 @@ Public Class AppTests
         Assert.True(saved)
     End Sub
 
+    <Fact>
+    Public Sub EachResourceIsABitmap()
+        For Each image In {My.Resources._1354014779_Close_Box_Red, My.Resources._1354015589_gnome_help,
+                My.Resources._1354015827_edit_clear, My.Resources._1358292412_stock_cell_phone,
+                My.Resources._1358292528_clean, My.Resources._1358292597_system_restart,
+                My.Resources._1358292698_interact, My.Resources._92197711, My.Resources.Info_Box_Blue__1_}
+            Assert.IsType(Of System.Drawing.Bitmap)(image)
+        Next
+    End Sub
 End Class
